@@ -21,15 +21,15 @@ Public Class errorlabel
         ' Opacity is zero before Show so the fade-in starts from invisible.
         Me.Opacity = 0
         Me.StartPosition = FormStartPosition.Manual
-        Dim ss As String
+        Dim alertName As String
         Dim i As Int32 = 1
         Do
-            ss = "alert" + i.ToString()
+            alertName = "alert" + i.ToString()
             ' A slot is free when no open form has the name "alert" plus its number. Slots run
             ' from 1 to 10, and the lowest free one sets how high this popup stacks.
-            Dim frm As errorlabel = CType(Application.OpenForms(ss), errorlabel)
+            Dim frm As errorlabel = CType(Application.OpenForms(alertName), errorlabel)
             If frm Is Nothing Then
-                Me.Name = ss
+                Me.Name = alertName
                 x = Screen.PrimaryScreen.WorkingArea.Width - Me.Width + 15
                 ' For example, a working-area height of 1040 and a Height of 78 put slot 2 at 1040
                 ' - 156 - 10 = 874.
